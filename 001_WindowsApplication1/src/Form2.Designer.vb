@@ -165,7 +165,7 @@ Partial Class Form2
         Me.FattureBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
         Me.FattureBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
         Me.FattureBindingNavigator.Name = "FattureBindingNavigator"
-        Me.FattureBindingNavigator.PositionItem = Me.BindingNavigatorSeparator
+        Me.FattureBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
         Me.FattureBindingNavigator.Size = New System.Drawing.Size(932, 25)
         Me.FattureBindingNavigator.TabIndex = 0
         Me.FattureBindingNavigator.Text = "BindingNavigator1"

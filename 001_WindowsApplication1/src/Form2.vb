@@ -6,6 +6,7 @@ Public Class Form2
         ' Validate and EndEdit push the pending text box edit into the current row first;
         ' otherwise UpdateAll would skip it.
         Me.Validate()
+        Me.ValidateChildren()
         Me.FattureBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CaldaFen)
 
@@ -35,10 +36,30 @@ Public Class Form2
     Private Sub FattureBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattureBindingSource.CurrentItemChanged
         ' Val gives 0 for empty or non-numeric text, so such rows skip the refill and keep the
         ' previous detail rows.
+        Me.IDTextBox.DataBindings("Text").ReadValue()
         If Val(Me.IDTextBox.Text) > 0 Then
             Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, Me.IDTextBox.Text)
         End If
         Me.Text = Me.IDTextBox.Text
+    End Sub
+
+    Private Sub FattureBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FattureBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew doesn't move to the added invoice, as .NET's does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.FattureBindingSource.Position = e.NewIndex
+    End Sub
+
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's BindingNavigator doesn't move to a typed position: Enter does it here, as on .NET.
+        If e.KeyCode = Keys.Enter Then Me.FattureBindingSource.Position = Val(Me.BindingNavigatorPositionItem.Text) - 1
+    End Sub
+
+    Private Sub FatturaDettaglioBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FatturaDettaglioBindingSource.PositionChanged
+        ' Mono moves the grid to the refilled list's first row before the grid holds it, onto its
+        ' empty "new row", which adds a row: give the grid the list first.
+        If Me.FatturaDettaglioDataGridView.Rows.Count = 1 AndAlso Me.FatturaDettaglioBindingSource.Count > 0 Then
+            Me.FatturaDettaglioDataGridView.DataSource = Nothing
+            Me.FatturaDettaglioDataGridView.DataSource = Me.FatturaDettaglioBindingSource
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -1,5 +1,9 @@
 Imports System.IO
 Imports Mono.Data.Sqlite
+Imports Xunit
+
+' The DataDirectory is one for the whole process, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' A fresh CaldaFen.db for each test: made from CaldaFen.sql in a new temporary folder, which
 ' becomes the DataDirectory that My.Settings.CaldaFenConnectionString points into.
