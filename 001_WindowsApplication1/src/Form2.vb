@@ -3,8 +3,8 @@ Public Class Form2
 
 
     Private Sub FattureBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattureBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push the pending text box edit into the current row first;
-        ' otherwise UpdateAll would skip it.
+        ' Validate (ValidateChildren under Mono, whose Validate does nothing) and EndEdit push the
+        ' pending text box edit into the current row first; otherwise UpdateAll would skip it.
         Me.Validate()
         Me.ValidateChildren()
         Me.FattureBindingSource.EndEdit()
@@ -36,6 +36,7 @@ Public Class Form2
     Private Sub FattureBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattureBindingSource.CurrentItemChanged
         ' Val gives 0 for empty or non-numeric text, so such rows skip the refill and keep the
         ' previous detail rows.
+        ' Mono raises this before it refreshes the bound text boxes: read the ID first.
         Me.IDTextBox.DataBindings("Text").ReadValue()
         If Val(Me.IDTextBox.Text) > 0 Then
             Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, Me.IDTextBox.Text)
@@ -54,12 +55,7 @@ Public Class Form2
     End Sub
 
     Private Sub FatturaDettaglioBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FatturaDettaglioBindingSource.PositionChanged
-        ' Mono moves the grid to the refilled list's first row before the grid holds it, onto its
-        ' empty "new row", which adds a row: give the grid the list first.
-        If Me.FatturaDettaglioDataGridView.Rows.Count = 1 AndAlso Me.FatturaDettaglioBindingSource.Count > 0 Then
-            Me.FatturaDettaglioDataGridView.DataSource = Nothing
-            Me.FatturaDettaglioDataGridView.DataSource = Me.FatturaDettaglioBindingSource
-        End If
+        GiveGridItsRows(Me.FatturaDettaglioDataGridView)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -340,7 +340,7 @@ Partial Class Form1
         'FattureBindingSource
         '
         Me.FattureBindingSource.DataMember = "Fatture"
-        Me.FattureBindingSource.DataSource = Me.CaldaFenBindingSource
+        Me.FattureBindingSource.DataSource = Me.CaldaFen
         '
         'CaldaFenBindingSource
         '
@@ -462,7 +462,7 @@ Partial Class Form1
         'FatturaDettaglioBindingSource
         '
         Me.FatturaDettaglioBindingSource.DataMember = "FatturaDettaglio"
-        Me.FatturaDettaglioBindingSource.DataSource = Me.CaldaFenBindingSource
+        Me.FatturaDettaglioBindingSource.DataSource = Me.CaldaFen
         '
         'FatturaDettaglioTableAdapter
         '

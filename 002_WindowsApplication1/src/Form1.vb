@@ -5,7 +5,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
+    Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click, DataGridView1.CurrentCellChanged
         Try
             ' With no current cell this throws, and the detail rows stay unchanged.
             Dim row As Integer = CType(sender, DataGridView).CurrentCell.RowIndex
@@ -33,6 +33,14 @@ Public Class Form1
 
     Private Sub DataGridView1_RowStateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowStateChangedEventArgs) Handles DataGridView1.RowStateChanged
         DataGridView1_Click(sender, e)
+    End Sub
+
+    Private Sub FattureBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FattureBindingSource.PositionChanged
+        GiveGridItsRows(DataGridView1)
+    End Sub
+
+    Private Sub FatturaDettaglioBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FatturaDettaglioBindingSource.PositionChanged
+        GiveGridItsRows(DataGridView2)
     End Sub
 
     Private Sub DataGridView1_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.RowValidating
