@@ -1,6 +1,8 @@
 Imports System.Data.SqlClient
 Public Class Form2
 
+    ' The invoice whose detail rows are loaded.
+    Private shownInvoice As Object
 
     Private Sub FattureBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattureBindingNavigatorSaveItem.Click
         ' Validate (ValidateChildren under Mono, whose Validate does nothing) and EndEdit push the
@@ -34,12 +36,19 @@ Public Class Form2
     End Sub
 
     Private Sub FattureBindingSource_CurrentItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FattureBindingSource.CurrentItemChanged
-        ' Val gives 0 for empty or non-numeric text, so such rows skip the refill and keep the
-        ' previous detail rows.
+        ' Val gives 0 for empty or non-numeric text, so such a row, as a new invoice, has no detail
+        ' rows.
         ' Mono raises this before it refreshes the bound text boxes: read the ID first.
         Me.IDTextBox.DataBindings("Text").ReadValue()
-        If Val(Me.IDTextBox.Text) > 0 Then
-            Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, Me.IDTextBox.Text)
+        ' This comes for an edit of the invoice too: only another invoice reloads the detail rows,
+        ' so their unsaved edits stay.
+        If Not Object.Equals(Me.FattureBindingSource.Current, shownInvoice) Then
+            shownInvoice = Me.FattureBindingSource.Current
+            If Val(Me.IDTextBox.Text) > 0 Then
+                Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, Me.IDTextBox.Text)
+            Else
+                Me.CaldaFen.FatturaDettaglio.Clear()
+            End If
         End If
         Me.Text = Me.IDTextBox.Text
     End Sub

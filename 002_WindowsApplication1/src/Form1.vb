@@ -11,7 +11,7 @@ Public Class Form1
             Dim row As Integer = CType(sender, DataGridView).CurrentCell.RowIndex
             ' Cell 0 is bound to "ID", so reordering the columns changes which value filters the
             ' details.
-            Dim ris As String = DataGridView1.Rows(row).Cells(0).Value.ToString
+            Dim ris As String = Convert.ToString(DataGridView1.Rows(row).Cells(0).Value)
             ' Val reads leading digits only: "12" gives 12, and an empty cell gives 0.
             Dim md As Integer = Val(ris)
             Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, md)

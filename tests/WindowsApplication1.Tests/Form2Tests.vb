@@ -76,12 +76,16 @@ Public Class Form2Tests
     Public Sub SaveInsertsAnAddedInvoice()
         TestDatabase.CreateWithInvoices()
         Using form As Form2 = ShowForm2()
+            form.BindingNavigatorMoveLastItem.PerformClick()
             form.BindingNavigatorAddNewItem.PerformClick()
+            ' The new invoice shows none of invoice 3's lines, which stay in the database.
+            Assert.Equal(0, form.CaldaFen.FatturaDettaglio.Count)
             form.IDTextBox.Text = "4"
             form.NominativoTextBox.Text = "Neri"
             form.FattureBindingNavigatorSaveItem.PerformClick()
         End Using
         Assert.Equal("Neri", TestDatabase.Scalar("SELECT Nominativo FROM Fatture WHERE ID = 4"))
+        Assert.Equal(2L, TestDatabase.Scalar("SELECT COUNT(*) FROM FatturaDettaglio WHERE IdFattura = 3"))
         Assert.Equal("Rossi", TestDatabase.Scalar("SELECT Nominativo FROM Fatture WHERE ID = 1"))
     End Sub
 
