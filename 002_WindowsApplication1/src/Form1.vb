@@ -11,10 +11,9 @@ Public Class Form1
             Dim row As Integer = CType(sender, DataGridView).CurrentCell.RowIndex
             ' Cell 0 is bound to "ID", so reordering the columns changes which value filters the
             ' details.
-            Dim ris As String = Convert.ToString(DataGridView1.Rows(row).Cells(0).Value)
             ' Val reads leading digits only: "12" gives 12, and an empty cell gives 0.
-            Dim md As Integer = Val(ris)
-            Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, md)
+            Dim invoiceID As Integer = Val(Convert.ToString(DataGridView1.Rows(row).Cells(0).Value))
+            Me.FatturaDettaglioTableAdapter.FillByDettaglio(Me.CaldaFen.FatturaDettaglio, invoiceID)
         Catch ex As Exception
 
         End Try
